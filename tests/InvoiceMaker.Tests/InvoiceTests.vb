@@ -39,4 +39,21 @@ Public Class InvoiceTests
         Assert.Contains("Thanks for your order.", lines(3))
     End Sub
 
+    <Fact>
+    Public Sub ExampleReadsQuotedAndEmptyFieldsFromItsFile()
+        CultureInfo.CurrentCulture = CultureInfo.InvariantCulture
+        Dim path = IO.Path.GetTempFileName()
+        IO.File.WriteAllText(path, "description,quantity,unit price,amount,taxable" & vbLf & """Patch, large"",1,4,,N" & vbLf & ",2,1.5,3,Y" & vbLf)
+        Dim output As New IO.StringWriter()
+        Console.SetOut(output)
+
+        InvoiceExample.Program.Main({path})
+        IO.File.Delete(path)
+
+        Dim lines = output.ToString().Split(Environment.NewLine, StringSplitOptions.RemoveEmptyEntries)
+        Assert.Equal(4, lines.Length)
+        Assert.Equal("""Patch, large"",1,4.00,,N", lines(1))
+        Assert.Equal(",2,1.50,3.00,Y", lines(2))
+    End Sub
+
 End Class
