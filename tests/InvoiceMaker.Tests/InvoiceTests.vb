@@ -12,9 +12,10 @@ Public Class InvoiceTests
         Dim lines = Render(New rptInvoice())
 
         Assert.Equal(2, lines.Length)
-        For Each expected In {"Sample Stitch Works, LLC", "Invoice #", "Bill To", "Ship To", "Description", "Quantity", "Unit Price", "Amount", "Invoice"}
+        For Each expected In {"Sample Stitch Works, LLC", "Invoice #", "Bill To", "Ship To", "Description", "Quantity", "Unit Price", "Amount"}
             Assert.Contains(expected, lines(0))
         Next
+        Assert.EndsWith(",Invoice", lines(0)) ' the title, last item of the header
         For Each expected In {"Sub Total", "Sales Tax", "Balance Due", "Thanks for your order."}
             Assert.Contains(expected, lines(1))
         Next
