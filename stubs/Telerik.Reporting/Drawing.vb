@@ -48,12 +48,10 @@ Namespace Drawing
     End Class
 
     Public Enum BorderType
-        None
         Solid
     End Enum
 
     Public Enum HorizontalAlign
-        Left
         Center
         Right
     End Enum
@@ -115,7 +113,6 @@ Namespace Drawing
 
         Public Enum LineDirection
             NS
-            EW
         End Enum
 
         Public Class LineShape
