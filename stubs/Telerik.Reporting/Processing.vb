@@ -62,7 +62,7 @@ Namespace Processing
         End Function
 
         Private Shared Function Quote(text As String) As String
-            If text.Contains(","c) OrElse text.Contains(""""c) Then Return """" & text.Replace("""", """""") & """"
+            If text.Contains(","c) OrElse text.Contains(""""c) OrElse text.Contains(vbCr) OrElse text.Contains(vbLf) Then Return """" & text.Replace("""", """""") & """"
             Return text
         End Function
 
