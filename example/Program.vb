@@ -5,7 +5,7 @@
 Public Module Program
 
     Public Sub Main(args As String())
-        Dim items As New DataTable()
+        Dim items As New DataTable() With {.Locale = Globalization.CultureInfo.InvariantCulture} ' the file writes 12.50 whatever the culture
         items.Columns.Add("item_desc", GetType(String))
         items.Columns.Add("item_quan", GetType(Decimal))
         items.Columns.Add("item_unitPrice", GetType(Decimal))

@@ -42,19 +42,18 @@ Public Class InvoiceTests
 
     <Fact>
     Public Sub ExampleReadsQuotedAndEmptyFieldsFromItsFile()
-        CultureInfo.CurrentCulture = CultureInfo.InvariantCulture
+        CultureInfo.CurrentCulture = New CultureInfo("de-DE") ' a decimal comma, while the file writes 1.5
         Dim path = IO.Path.GetTempFileName()
-        IO.File.WriteAllText(path, "description,quantity,unit price,amount,taxable" & vbLf & """Patch, large"",1,4,,N" & vbLf & ",2,1.5,3,Y" & vbLf)
+        IO.File.WriteAllText(path, "description,quantity,unit price,amount,taxable" & vbLf & """Patch, large"",1,4,,N" & vbLf & ",2,1.5,3,Y" & vbLf & """Hem" & vbLf & "cuffs"",1,2,2,Y" & vbLf)
         Dim output As New IO.StringWriter()
         Console.SetOut(output)
 
         InvoiceExample.Program.Main({path})
         IO.File.Delete(path)
 
-        Dim lines = output.ToString().Split(Environment.NewLine, StringSplitOptions.RemoveEmptyEntries)
-        Assert.Equal(4, lines.Length)
-        Assert.Equal("""Patch, large"",1,4.00,,N", lines(1))
-        Assert.Equal(",2,1.50,3.00,Y", lines(2))
+        Dim printed = output.ToString()
+        Dim items = printed.Substring(printed.IndexOf(Environment.NewLine) + Environment.NewLine.Length) ' after the header line
+        Assert.Equal(String.Join(Environment.NewLine, """Patch, large"",1,""4,00"",,N", ",2,""1,50"",""3,00"",Y", """Hem" & vbLf & "cuffs"",1,""2,00"",""2,00"",Y", "Sub Total,Sales Tax,Balance Due,,,,10.5,%,Thanks for your order.", ""), items)
     End Sub
 
 End Class
